@@ -9,7 +9,7 @@ Public Class frmModernSettings
     Private Sub Form3_Load(sender As Object, e As EventArgs) Handles Me.Load
         ControlsDPIScale()
 
-        ApplyListViewThemeRecursive(AppList)
+        AppHelper.ApplyOptionsToListView(AppList)
 
         AppList.BeginUpdate()
 
@@ -22,7 +22,7 @@ Public Class frmModernSettings
                 ' Removes every "App_" in the name, not only a leading one, so the shown name is
                 ' the file name without extension minus that text.
                 Dim iconName As String = Path.GetFileNameWithoutExtension(iconFileFullName).Replace("App_", "")
-                AddLVItemSettings(OpenShellWindowsSettingsFolder & "_Apps", iconName, AppList, IconImageList, iconFileFullName, "", False, SettingsPath & SettingsSubFolder, ModernString)
+                AppHelper.AddProgramToListView(OpenShellWindowsSettingsFolder & "_Apps", iconName, AppList, IconImageList, iconFileFullName, "", False, SettingsPath & SettingsSubFolder, ModernString)
             End If
         Next
 
@@ -39,11 +39,11 @@ Public Class frmModernSettings
 
     Private Sub livModernApp_DoubleClick(sender As Object, e As EventArgs) Handles AppList.DoubleClick
         Me.Cursor = Cursors.WaitCursor
-        OpenAppfromList(CType(sender, ListView))
+        AppHelper.ListViewItem_DoubleClick(CType(sender, ListView))
         Me.Cursor = Cursors.Default
     End Sub
 
     Public Sub livModernApp_SelectedIndexChanged(sender As Object, e As EventArgs) Handles AppList.SelectedIndexChanged
-        SelectedItem(AppList)
+        AppHelper.ListView_SelectedIndexChanged(AppList)
     End Sub
 End Class
