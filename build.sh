@@ -14,7 +14,10 @@ test)
     # The registry the tests touch is their own: Mono keeps HKCU under $HOME and HKLM under MONO_REGISTRY_PATH.
     export HOME="$scratch/home" MONO_REGISTRY_PATH="$scratch/registry"
     mkdir -p "$HOME" "$MONO_REGISTRY_PATH"
-    xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" tests/bin/Debug/net48/Tests.dll -xml "$scratch/results.xml" -noshadow -parallel none || true
+    # Under Mono a program path "\diskpart.exe" is looked up as a file of that name in the current folder.
+    cd tests/bin/Debug/net48
+    install -m 755 ../../../../stubs/DiskPart/bin/Debug/net48/diskpart.exe './\diskpart.exe'
+    xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" Tests.dll -xml "$scratch/results.xml" -noshadow -parallel none || true
     passed=$(grep -o 'passed="[0-9]*"' "$scratch/results.xml" | head -1 | grep -o '[0-9]*' || echo 0)
     failed=$(grep -o 'failed="[0-9]*"' "$scratch/results.xml" | head -1 | grep -o '[0-9]*' || echo 1)
     echo "$passed passed, $failed failed"
@@ -23,11 +26,11 @@ test)
 run)
     program="$2"; shift 2
     dir="002_HotkeyManager"; [ "$program" = WindowsUtilities ] && dir="003_WindowsUtilities"
-    if [ "$program" = Windows10Manager ]; then
-        dir="004_Windows10Manager"
-        # The form starts Environment.SystemDirectory & "\diskpart.exe"; SystemDirectory is empty under Mono.
-        cp stubs/DiskPart/bin/Debug/net48/diskpart.exe /diskpart.exe
-    fi
-    exec xvfb-run -a -s "-screen 0 1280x1024x24" mono "$dir/src/bin/Debug/net48/$program.exe" "$@"
+    [ "$program" = Windows10Manager ] && dir="004_Windows10Manager"
+    cd "$dir/src/bin/Debug/net48"
+    # The write protection starts Environment.SystemDirectory & "\diskpart.exe": SystemDirectory is
+    # empty under Mono, which then looks for a file named "\diskpart.exe" in the current folder.
+    [ "$program" = Windows10Manager ] && install -m 755 ../../../../../stubs/DiskPart/bin/Debug/net48/diskpart.exe './\diskpart.exe'
+    exec xvfb-run -a -s "-screen 0 1280x1024x24" mono "$program.exe" "$@"
     ;;
 esac

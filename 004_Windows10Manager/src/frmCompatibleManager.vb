@@ -11,7 +11,7 @@ Public Class frmCompatibleManager
 
 #Region "********************全局变量********************"
     'MultiLanguaged字符串
-    Dim str1 As String = "Total: "
+    Dim str1 As String = "Total"
     Dim str2 As String = "If you don't set permissions requirements, the default is ""TRUE"""
     Dim str3 As String = "Executable Files("
     Dim str4 As String = "*.exe"

@@ -72,7 +72,7 @@ Partial Public Class frmSecurityDriveProgram
     ''' the scan.
     ''' </summary>
     Private Sub InitDiskWriteProtection()
-        Dim words = objWMI.Get(DiskDriveClassName())
+        Dim words = objWMI.InstancesOf(DiskDriveClassName())
         For Each word As Object In words
             Try
                 Dim id As String = word.DeviceId.ToString
@@ -106,7 +106,7 @@ Partial Public Class frmSecurityDriveProgram
                 dev.Cells.Add(New DevComponents.AdvTree.Cell(size))
                 ' The Tag is what the enable and restore buttons hand to SetDiskReadOnly as the
                 ' disk number for the diskpart script.
-                dev.Tag = word.Partitions.ToString
+                dev.Tag = word.Index.ToString
                 SetAdvTreeNodeHeight(dev)
                 atDiskWP.Nodes.Add(dev)
             Catch ex As Exception
@@ -443,7 +443,7 @@ Partial Public Class frmSecurityDriveProgram
                         aNode.Cells.Add(New DevComponents.AdvTree.Cell(Format))
 
                         Dim IsCDcell As New DevComponents.AdvTree.Cell
-                        If System.IO.Directory.Exists(DriveName(0) + "autorun.inf") Then
+                        If System.IO.Directory.Exists(DriveName + "autorun.inf") Then
                             IsCDcell.Images.Image = MyClsIcon.GetImageFromMyDLLByDPI(42, 16)
                         End If
                         aNode.Cells.Add(IsCDcell)
@@ -489,7 +489,7 @@ Partial Public Class frmSecurityDriveProgram
                 Else
                     IsNTFS = False
                 End If
-                SetDriveAutorun(DriveLetter(0), IsNTFS)
+                SetDriveAutorun(DriveLetter, IsNTFS)
             End If
         Next
         ' The list is rebuilt so its columns show the new state. This also clears every check.

@@ -71,7 +71,17 @@ Namespace DevComponents.AdvTree
         Public Property Name As String = ""
         Public Property Tag As Object
         Public Property Image As Image
+        Private checkedValue As Boolean
         Public Property Checked As Boolean
+            Get
+                Return checkedValue
+            End Get
+            Set(value As Boolean)
+                If value = checkedValue Then Return
+                checkedValue = value
+                If Tree IsNot Nothing Then Tree.OnAfterCheck(Me)
+            End Set
+        End Property
         Public Property CheckBoxVisible As Boolean
         Public Property Visible As Boolean = True
         Public Property Style As ElementStyle
@@ -129,6 +139,11 @@ Namespace DevComponents.AdvTree
         Public Property PathSeparator As String = "\"
         Public Property NodeSpacing As Integer
         Public Event SelectedIndexChanged(sender As Object, e As EventArgs)
+        ' Raised after a node's Checked changed.
+        Public Event AfterCheck(sender As Object, e As EventArgs)
+        Friend Sub OnAfterCheck(node As Node)
+            RaiseEvent AfterCheck(node, EventArgs.Empty)
+        End Sub
         Private selected As Node
         Public Property SelectedNode As Node
             Get

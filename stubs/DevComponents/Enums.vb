@@ -10,7 +10,7 @@ Namespace DevComponents.DotNetBar
     End Enum
 
     Public Enum eDotNetBarStyle
-        VS
+        VS2010
         Metro
         StyleManagerControlled
     End Enum

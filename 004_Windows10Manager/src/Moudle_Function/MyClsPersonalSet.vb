@@ -1,0 +1,11 @@
+Namespace Moudle_Function
+
+    ''' <summary>
+    ''' The personal settings behind frmCustomSystem. Its first commit declares a field of this
+    ''' type and uses no member of it.
+    ''' </summary>
+    Public Class MyClsPersonalSet
+
+    End Class
+
+End Namespace
