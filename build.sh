@@ -7,6 +7,14 @@ set -euo pipefail
 cd "$(dirname "$0")"
 dotnet build W10M.slnx -nologo -v q -clp:ErrorsOnly
 export MONO_IOMAP=all
+# Windows10Manager starts Environment.SystemDirectory & "\diskpart.exe", and SystemDirectory is empty
+# under Mono. Mono then wants an executable file named "\diskpart.exe" in the current folder and a
+# readable /diskpart.exe (the name with its backslash turned), so the stand-in goes to both.
+diskpart_stand_in() {
+    install -m 755 "$root/stubs/DiskPart/bin/Debug/net48/diskpart.exe" './\diskpart.exe'
+    install -m 755 "$root/stubs/DiskPart/bin/Debug/net48/diskpart.exe" /diskpart.exe
+}
+root="$(pwd)"
 case "${1:-}" in
 test)
     runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
@@ -14,9 +22,8 @@ test)
     # The registry the tests touch is their own: Mono keeps HKCU under $HOME and HKLM under MONO_REGISTRY_PATH.
     export HOME="$scratch/home" MONO_REGISTRY_PATH="$scratch/registry"
     mkdir -p "$HOME" "$MONO_REGISTRY_PATH"
-    # Under Mono a program path "\diskpart.exe" is looked up as a file of that name in the current folder.
     cd tests/bin/Debug/net48
-    install -m 755 ../../../../stubs/DiskPart/bin/Debug/net48/diskpart.exe './\diskpart.exe'
+    diskpart_stand_in
     xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" Tests.dll -xml "$scratch/results.xml" -noshadow -parallel none || true
     passed=$(grep -o 'passed="[0-9]*"' "$scratch/results.xml" | head -1 | grep -o '[0-9]*' || echo 0)
     failed=$(grep -o 'failed="[0-9]*"' "$scratch/results.xml" | head -1 | grep -o '[0-9]*' || echo 1)
@@ -28,9 +35,7 @@ run)
     dir="002_HotkeyManager"; [ "$program" = WindowsUtilities ] && dir="003_WindowsUtilities"
     [ "$program" = Windows10Manager ] && dir="004_Windows10Manager"
     cd "$dir/src/bin/Debug/net48"
-    # The write protection starts Environment.SystemDirectory & "\diskpart.exe": SystemDirectory is
-    # empty under Mono, which then looks for a file named "\diskpart.exe" in the current folder.
-    [ "$program" = Windows10Manager ] && install -m 755 ../../../../../stubs/DiskPart/bin/Debug/net48/diskpart.exe './\diskpart.exe'
+    [ "$program" = Windows10Manager ] && diskpart_stand_in
     exec xvfb-run -a -s "-screen 0 1280x1024x24" mono "$program.exe" "$@"
     ;;
 esac

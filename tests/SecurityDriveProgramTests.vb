@@ -57,6 +57,7 @@ Public Class SecurityDriveProgramTests
         Registry.LocalMachine.DeleteSubKeyTree(Storage, False)
         Registry.LocalMachine.CreateSubKey(RemovableClass).SetValue("Deny_Write", 1)
         Using form = OpenForm()
+            form.SuperTabControl1.SelectedTab = form.stiRSD
             Assert.False(form.cbcbRemovable.CheckBoxItems(0).Checked)
             Assert.True(form.cbcbRemovable.CheckBoxItems(1).Checked)
             form.cbRemovable.Checked = True
@@ -93,6 +94,7 @@ Public Class SecurityDriveProgramTests
         list.SetValue("1", "first.exe")
         list.SetValue("2", "second.exe")
         Using form = OpenForm()
+            form.SuperTabControl1.SelectedTab = form.stiRestrictProgram
             Dim tree As AdvTree = form.atRestrictedProgram
             Assert.Equal({"first.exe", "second.exe"}, tree.Nodes.Select(Function(n) n.Text))
             ModalAnswer.FileDialog(NewProgram())
@@ -124,6 +126,7 @@ Public Class SecurityDriveProgramTests
         list.SetValue("1", "first.exe")
         list.SetValue("2", "second.exe")
         Using form = OpenForm()
+            form.SuperTabControl1.SelectedTab = form.stiRestrictProgram
             Dim tree As AdvTree = form.atProgramRun
             ModalAnswer.FileDialog(NewProgram())
             form.btnXAddRunExe.PerformClick()
@@ -171,6 +174,7 @@ Public Class SecurityDriveProgramTests
     <Fact>
     Public Sub DiskImmunity_SelectAllImmunizesAndUnimmunizeRemovesTheFolder()
         Using form = OpenForm()
+            form.SuperTabControl1.SelectedTab = form.stiDiskImmunity
             Dim tree As AdvTree = form.atDiskImmunity
             Dim folders As String() = tree.Nodes.Select(Function(n) n.Text + "autorun.inf").ToArray()
             Try

@@ -1,5 +1,5 @@
 ' Stand-in for DevComponents AdvTree (part of the commercial DotNetBar suite that no registry here
-' serves): a grid of rows with column headers, images, check boxes and controls hosted in cells.
+' serves): the rows, cells and columns of the grid; the grid control itself is in AdvTreeControl.vb.
 Imports System.ComponentModel
 Imports DevComponents.DotNetBar
 
@@ -26,14 +26,44 @@ Namespace DevComponents.AdvTree
     End Class
 
     Public Class Cell
+        Private textValue As String = ""
+        Private hostedControlValue As Control
+        Private hostedItemValue As BaseItem
+
         Public Sub New()
         End Sub
         Public Sub New(text As String)
             Me.Text = text
         End Sub
-        Public Property Text As String = ""
+        Public Property Text As String
+            Get
+                Return textValue
+            End Get
+            Set(value As String)
+                textValue = value
+                Parent?.Tree?.Invalidate()
+            End Set
+        End Property
+        ''' <summary>A control shown and usable inside the cell (a child of the tree).</summary>
         Public Property HostedControl As Control
+            Get
+                Return hostedControlValue
+            End Get
+            Set(value As Control)
+                hostedControlValue = value
+                Parent?.Tree?.Arrange()
+            End Set
+        End Property
+        ''' <summary>An item drawn inside the cell; a SwitchButtonItem toggles when clicked.</summary>
         Public Property HostedItem As BaseItem
+            Get
+                Return hostedItemValue
+            End Get
+            Set(value As BaseItem)
+                hostedItemValue = value
+                Parent?.Tree?.Arrange()
+            End Set
+        End Property
         Public ReadOnly Property Images As New CellImages
         Public Property Parent As Node
     End Class
@@ -47,10 +77,23 @@ Namespace DevComponents.AdvTree
         Protected Overrides Sub InsertItem(index As Integer, item As Cell)
             item.Parent = owner
             MyBase.InsertItem(index, item)
+            owner.Tree?.Arrange()
+        End Sub
+        Protected Overrides Sub RemoveItem(index As Integer)
+            MyBase.RemoveItem(index)
+            owner.Tree?.Arrange()
         End Sub
     End Class
 
+    ''' <summary>A row: Cells(0) is its own text, shown with Image (and a check box when CheckBoxVisible); added cells follow.</summary>
     Public Class Node
+        Private checkedValue As Boolean
+        Private checkBoxVisibleValue As Boolean
+        Private visibleValue As Boolean = True
+        Private imageValue As Image
+        Private styleValue As ElementStyle
+        Private heightValue As Integer
+
         Public Sub New()
             Cells = New CellCollection(Me)
             Cells.Add(New Cell())
@@ -71,7 +114,14 @@ Namespace DevComponents.AdvTree
         Public Property Name As String = ""
         Public Property Tag As Object
         Public Property Image As Image
-        Private checkedValue As Boolean
+            Get
+                Return imageValue
+            End Get
+            Set(value As Image)
+                imageValue = value
+                Tree?.Arrange()
+            End Set
+        End Property
         Public Property Checked As Boolean
             Get
                 Return checkedValue
@@ -79,13 +129,47 @@ Namespace DevComponents.AdvTree
             Set(value As Boolean)
                 If value = checkedValue Then Return
                 checkedValue = value
-                If Tree IsNot Nothing Then Tree.OnAfterCheck(Me)
+                Tree?.OnAfterCheck(Me)
             End Set
         End Property
         Public Property CheckBoxVisible As Boolean
-        Public Property Visible As Boolean = True
+            Get
+                Return checkBoxVisibleValue
+            End Get
+            Set(value As Boolean)
+                checkBoxVisibleValue = value
+                Tree?.Arrange()
+            End Set
+        End Property
+        Public Property Visible As Boolean
+            Get
+                Return visibleValue
+            End Get
+            Set(value As Boolean)
+                visibleValue = value
+                Tree?.Arrange()
+            End Set
+        End Property
+        ''' <summary>The row's own look; its TextColor colours the row's text.</summary>
         Public Property Style As ElementStyle
+            Get
+                Return styleValue
+            End Get
+            Set(value As ElementStyle)
+                styleValue = value
+                Tree?.Invalidate()
+            End Set
+        End Property
+        ''' <summary>The row's least height (0: as high as its content needs).</summary>
         Public Property Height As Integer
+            Get
+                Return heightValue
+            End Get
+            Set(value As Integer)
+                heightValue = value
+                Tree?.Arrange()
+            End Set
+        End Property
         Public Property Tree As AdvTree
         Public Sub Remove()
             If Tree IsNot Nothing Then Tree.Nodes.Remove(Me)
@@ -105,67 +189,22 @@ Namespace DevComponents.AdvTree
         Protected Overrides Sub InsertItem(index As Integer, item As Node)
             item.Tree = owner
             MyBase.InsertItem(index, item)
+            owner.Arrange()
         End Sub
         Protected Overrides Sub RemoveItem(index As Integer)
             Dim node As Node = Me(index)
             MyBase.RemoveItem(index)
             node.Tree = Nothing
             If owner.SelectedNode Is node Then owner.SelectedNode = Nothing
+            owner.Arrange()
         End Sub
         Protected Overrides Sub ClearItems()
+            For Each node As Node In Me
+                node.Tree = Nothing
+            Next
             MyBase.ClearItems()
             owner.SelectedNode = Nothing
-        End Sub
-    End Class
-
-    Public Class AdvTree
-        Inherits Control
-        Implements ISupportInitialize
-        Public Sub New()
-            Nodes = New NodeCollection(Me)
-        End Sub
-        Public ReadOnly Property Columns As New List(Of ColumnHeader)
-        Public ReadOnly Property Nodes As NodeCollection
-        Public ReadOnly Property Styles As New List(Of ElementStyle)
-        Public ReadOnly Property BackgroundStyle As New ElementStyle
-        Public Property DoubleClickTogglesNode As Boolean
-        Public Property DragDropEnabled As Boolean
-        Public Property DragDropNodeCopyEnabled As Boolean
-        Public Property ExpandWidth As Integer
-        Public Property GridColumnLines As Boolean
-        Public Property LicenseKey As String = ""
-        Public Property NodeStyle As ElementStyle
-        Public Property NodesConnector As NodeConnector
-        Public Property PathSeparator As String = "\"
-        Public Property NodeSpacing As Integer
-        Public Event SelectedIndexChanged(sender As Object, e As EventArgs)
-        ' Raised after a node's Checked changed.
-        Public Event AfterCheck(sender As Object, e As EventArgs)
-        Friend Sub OnAfterCheck(node As Node)
-            RaiseEvent AfterCheck(node, EventArgs.Empty)
-        End Sub
-        Private selected As Node
-        Public Property SelectedNode As Node
-            Get
-                Return selected
-            End Get
-            Set(value As Node)
-                If value Is selected Then Return
-                selected = value
-                RaiseEvent SelectedIndexChanged(Me, EventArgs.Empty)
-                Invalidate()
-            End Set
-        End Property
-        Public ReadOnly Property SelectedNodes As List(Of Node)
-            Get
-                Dim list As New List(Of Node)
-                If selected IsNot Nothing Then list.Add(selected)
-                Return list
-            End Get
-        End Property
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+            owner.Arrange()
         End Sub
     End Class
 

@@ -1,5 +1,5 @@
 ' Stand-in for the DevComponents DotNetBar suite (a commercial control library that no registry
-' here serves): the items, buttons, tips and panels that the project's forms use.
+' here serves): the styles, buttons and items that the project's forms use.
 Imports System.ComponentModel
 
 Namespace DevComponents.DotNetBar
@@ -34,12 +34,35 @@ Namespace DevComponents.DotNetBar
     ''' <summary>A push button; it stays a Button so that AcceptButton and CancelButton take it.</summary>
     Public Class ButtonX
         Inherits Button
+        Private textColorValue As Color = Color.Empty
+        Private textAlignmentValue As eButtonTextAlignment
         Public Property ColorTable As eButtonColor
         Public Property Style As eDotNetBarStyle
+        ''' <summary>A glyph of an icon font that is not here: nothing is drawn for it.</summary>
         Public Property Symbol As String = ""
         Public Property SymbolSet As eSymbolSet
         Public Property TextAlignment As eButtonTextAlignment
-        Public Property TextColor As Color = Color.Empty
+            Get
+                Return textAlignmentValue
+            End Get
+            Set(value As eButtonTextAlignment)
+                textAlignmentValue = value
+                Select Case value
+                    Case eButtonTextAlignment.Left : TextAlign = ContentAlignment.MiddleLeft
+                    Case eButtonTextAlignment.Right : TextAlign = ContentAlignment.MiddleRight
+                    Case Else : TextAlign = ContentAlignment.MiddleCenter
+                End Select
+            End Set
+        End Property
+        Public Property TextColor As Color
+            Get
+                Return textColorValue
+            End Get
+            Set(value As Color)
+                textColorValue = value
+                If Not value.IsEmpty Then ForeColor = value
+            End Set
+        End Property
     End Class
 
     Public Class BaseItem
@@ -67,136 +90,52 @@ Namespace DevComponents.DotNetBar
         Public Property Image As Image
     End Class
 
-    ''' <summary>An on/off switch hosted in a tree cell.</summary>
+    ''' <summary>An on/off switch hosted in a tree cell: the tree draws it and a click on it toggles Value.</summary>
     Public Class SwitchButtonItem
         Inherits BaseItem
+        Private valueField As Boolean
         Public Property OnText As String = "ON"
         Public Property OffText As String = "OFF"
         Public Property ButtonHeight As Integer = 20
         Public Property ItemAlignment As eItemAlignment
+        ''' <summary>True when on (OnText shows).</summary>
         Public Property Value As Boolean
-    End Class
-
-    Public Class BalloonTip
-        Inherits Component
-        Private ReadOnly captions As New Dictionary(Of Control, String)
-        Private ReadOnly texts As New Dictionary(Of Control, String)
-        Public Event BalloonDisplaying(sender As Object, e As EventArgs)
-        Public Sub SetBalloonCaption(control As Control, caption As String)
-            captions(control) = caption
-        End Sub
-        Public Sub SetBalloonText(control As Control, text As String)
-            texts(control) = text
-        End Sub
-        Public Function GetBalloonCaption(control As Control) As String
-            Return If(captions.ContainsKey(control), captions(control), Nothing)
-        End Function
-        Public Function GetBalloonText(control As Control) As String
-            Return If(texts.ContainsKey(control), texts(control), Nothing)
-        End Function
-    End Class
-
-    Public Class ToastNotification
-        Public Shared Sub Show(parent As Control, message As String, image As Image, timeoutMilliseconds As Integer, position As eToastPosition)
-        End Sub
-    End Class
-
-    Public Class ColorEx
-        Public Property Color As Color = Color.Empty
-        Public Property ColorSchemePart As eColorSchemePart
-    End Class
-
-    Public Class ItemStyle
-        Public Property Alignment As StringAlignment
-        Public ReadOnly Property BackColor1 As New ColorEx
-        Public ReadOnly Property BackColor2 As New ColorEx
-        Public ReadOnly Property ForeColor As New ColorEx
-        Public ReadOnly Property BorderColor As New ColorEx
-        Public Property Border As eBorderType
-        Public Property GradientAngle As Integer
-        Public Property Font As Font
-    End Class
-
-    ''' <summary>A panel under a title bar; clicking the title expands or collapses it.</summary>
-    Public Class ExpandablePanel
-        Inherits Panel
-        Public Property CanvasColor As Color
-        Public Property CollapseDirection As eCollapseDirection
-        Public Property ColorSchemeStyle As eDotNetBarStyle
-        Public Property DisabledBackColor As Color
-        Public Property ExpandOnTitleClick As Boolean
-        Public Property Expanded As Boolean = True
-        Public Property ExpandedBounds As Rectangle
-        Public Property TitleHeight As Integer = 26
-        Public Property TitleText As String = ""
-        Public ReadOnly Property Style As New ItemStyle
-        Public ReadOnly Property TitleStyle As New ItemStyle
-    End Class
-
-    Public Class SuperTabItem
-        Inherits BaseItem
-        Public Property AttachedControl As Control
-        Public Property GlobalItem As Boolean
-        Public Property Symbol As String = ""
-        Public Property SymbolSet As eSymbolSet
-    End Class
-
-    Public Class SuperTabControlPanel
-        Inherits Panel
-        Public Property TabItem As SuperTabItem
-    End Class
-
-    Public Class SuperTabStripSelectedTabChangedEventArgs
-        Inherits EventArgs
-        Public Sub New(oldValue As BaseItem, newValue As BaseItem)
-            Me.OldValue = oldValue
-            Me.NewValue = newValue
-        End Sub
-        Public ReadOnly Property OldValue As BaseItem
-        Public ReadOnly Property NewValue As BaseItem
-    End Class
-
-    Public Class SuperTabControlBox
-        Inherits BaseItem
-        Public ReadOnly Property CloseBox As New BaseItem
-        Public ReadOnly Property MenuBox As New BaseItem
-    End Class
-
-    ''' <summary>Tabs in a strip over their panels; clicking a tab shows its panel.</summary>
-    Public Class SuperTabControl
-        Inherits Control
-        Implements ISupportInitialize
-        Public ReadOnly Property ControlBox As New SuperTabControlBox
-        Public ReadOnly Property Tabs As New SubItemsCollection
-        Public Property ReorderTabsEnabled As Boolean
-        Public Property TabHorizontalSpacing As Integer
-        Public Property TabLayoutType As eSuperTabLayoutType
-        Public Property TabStyle As eSuperTabStyle
-        Public Event SelectedTabChanged(sender As Object, e As SuperTabStripSelectedTabChangedEventArgs)
-        Private selectedIndex As Integer = -1
-        Public Property SelectedTabIndex As Integer
             Get
-                Return selectedIndex
+                Return valueField
             End Get
-            Set(value As Integer)
-                If value = selectedIndex Then Return
-                Dim oldTab As BaseItem = SelectedTab
-                selectedIndex = value
-                RaiseEvent SelectedTabChanged(Me, New SuperTabStripSelectedTabChangedEventArgs(oldTab, SelectedTab))
+            Set(value As Boolean)
+                valueField = value
+                If Host IsNot Nothing Then Host.Invalidate()
             End Set
         End Property
-        Public Property SelectedTab As SuperTabItem
-            Get
-                If selectedIndex < 0 OrElse selectedIndex >= Tabs.Count Then Return Nothing
-                Return TryCast(Tabs(selectedIndex), SuperTabItem)
-            End Get
-            Set(value As SuperTabItem)
-                SelectedTabIndex = Tabs.IndexOf(value)
-            End Set
-        End Property
-        Public Sub BeginInit() Implements ISupportInitialize.BeginInit
-        End Sub
-        Public Sub EndInit() Implements ISupportInitialize.EndInit
+
+        ''' <summary>The control that draws this item.</summary>
+        Friend Property Host As Control
+
+        ''' <summary>The switch's place in a cell: ButtonHeight high, wide enough for the longer text and the knob.</summary>
+        Friend Function GetBounds(cell As Rectangle, font As Font) As Rectangle
+            Dim h As Integer = Math.Max(4, Math.Min(ButtonHeight, cell.Height - 2))
+            Dim textWidth As Integer = Math.Max(TextRenderer.MeasureText(OnText, font).Width, TextRenderer.MeasureText(OffText, font).Width)
+            Dim w As Integer = Math.Max(h, Math.Min(cell.Width - 4, textWidth + h + 6))
+            Dim x As Integer = cell.X + 2
+            If ItemAlignment = eItemAlignment.Center Then x = cell.X + (cell.Width - w) \ 2
+            If ItemAlignment = eItemAlignment.Far Then x = cell.Right - w - 2
+            Return New Rectangle(x, cell.Y + (cell.Height - h) \ 2, w, h)
+        End Function
+
+        ''' <summary>A coloured track showing OnText or OffText, with the knob at the right when on and at the left when off.</summary>
+        Friend Sub Draw(g As Graphics, cell As Rectangle, font As Font)
+            Dim r As Rectangle = GetBounds(cell, font)
+            Dim knobWidth As Integer = r.Height
+            Using back As New SolidBrush(If(Value, Color.FromArgb(76, 160, 76), Color.FromArgb(150, 150, 150)))
+                g.FillRectangle(back, r)
+            End Using
+            Dim knob As New Rectangle(If(Value, r.Right - knobWidth, r.X), r.Y, knobWidth, r.Height)
+            Dim textArea As New Rectangle(If(Value, r.X, r.X + knobWidth), r.Y, r.Width - knobWidth, r.Height)
+            ControlPaint.DrawButton(g, knob, ButtonState.Normal)
+            TextRenderer.DrawText(g, If(Value, OnText, OffText), font, textArea, Color.White,
+                                  TextFormatFlags.HorizontalCenter Or TextFormatFlags.VerticalCenter Or TextFormatFlags.SingleLine Or TextFormatFlags.EndEllipsis)
+            g.DrawRectangle(SystemPens.ControlDarkDark, r.X, r.Y, r.Width - 1, r.Height - 1)
         End Sub
     End Class
 
