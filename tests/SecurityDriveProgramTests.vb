@@ -179,6 +179,7 @@ Public Class SecurityDriveProgramTests
             Dim folders As String() = tree.Nodes.Select(Function(n) n.Text + "autorun.inf").ToArray()
             Try
                 Assert.NotEmpty(folders)
+                Assert.DoesNotContain(tree.Nodes, Function(n) n.Cells(2).Text = "Unknown")
                 Assert.False(form.btnXImmunize.Enabled)
                 GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.cbImmunitySelectAll, {EventArgs.Empty})
                 Assert.True(tree.Nodes.All(Function(n) n.Checked))

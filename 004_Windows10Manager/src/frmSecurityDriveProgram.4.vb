@@ -430,7 +430,7 @@ Partial Public Class frmSecurityDriveProgram
                         Drive.DriveType = DriveType.Removable Then
                         Dim DriveName As String = Drive.Name
                         Dim VolumeLabel = Drive.VolumeLabel
-                        Dim vType = TransferTypeName(Convert.ToString(Drive.DriveType))
+                        Dim vType = TransferTypeName(Drive.DriveType.ToString())
                         Dim Format As String = Drive.DriveFormat
                         Dim fileICO2 = MyClsIcon.GetFileFolderDefaultIcon(DriveName, MyClsIcon.IconSize.Small)
                         If fileICO2 Is Nothing Then
