@@ -79,7 +79,7 @@ Partial Public Class frmSecurityDriveProgram
     Private Sub SavePermission(CheckBoxComboBoxName As PresentationControls.CheckBoxComboBox, Extra As String)
         Dim TickedValue As Integer = 1
         If Extra <> "" Then TickedValue = BitConverter.ToInt32(Extra.Split(" "c).Select(Function(b) Convert.ToByte(b, 16)).ToArray(), 0)
-        Using Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey("Software\Policies\Microsoft\Windows\RemovableStorageDevices\" & CheckBoxComboBoxName.Tag.ToString)
+        Using Key As Microsoft.Win32.RegistryKey = Microsoft.Win32.Registry.LocalMachine.CreateSubKey(Moudle_Function.MyClsSysSecurity.RemovableStorageDevices & "\" & CheckBoxComboBoxName.Tag.ToString)
             For Each Item As PresentationControls.CheckBoxComboBoxItem In CheckBoxComboBoxName.CheckBoxItems
                 Key.SetValue(Item.Tag.ToString, If(Item.Checked, TickedValue, 0), Microsoft.Win32.RegistryValueKind.DWord)
             Next

@@ -12,7 +12,8 @@ Namespace Moudle_Function
     Public Class MyClsSysSecurity
 
         Private Const ExplorerPolicies As String = "Software\Microsoft\Windows\CurrentVersion\Policies\Explorer"
-        Private Const RemovableStorageDevices As String = "Software\Policies\Microsoft\Windows\RemovableStorageDevices"
+        ' The removable storage policy; each device class keeps its permissions in a subkey.
+        Friend Const RemovableStorageDevices As String = "Software\Policies\Microsoft\Windows\RemovableStorageDevices"
         Private Const DeviceInstall As String = "Software\Policies\Microsoft\Windows\DeviceInstall"
         Private Const USBSTOR As String = "SYSTEM\CurrentControlSet\Services\USBSTOR"
         Private Const WindowsSearch As String = "Software\Policies\Microsoft\Windows\Windows Search"
