@@ -60,4 +60,24 @@ Public Class Windows10ManagerFormsTests
         End Using
     End Sub
 
+    <Fact>
+    Public Sub CustomSystem_CompatibilityManagerButtonOpensTheRunAsAdministratorListOverIt()
+        Using form As New frmCustomSystem(), closer As New Timer With {.Interval = 100}
+            form.Show()
+            Dim opened As frmCompatibleManager = Nothing, owner As Form = Nothing
+            AddHandler closer.Tick,
+                Sub()
+                    opened = Application.OpenForms.OfType(Of frmCompatibleManager)().FirstOrDefault(Function(f) f.Modal)
+                    If opened Is Nothing Then Return
+                    closer.Stop()
+                    owner = opened.Owner
+                    opened.Close()
+                End Sub
+            closer.Start()
+            form.btnxCompatibilityManager.PerformClick()
+            Assert.NotNull(opened)
+            Assert.Same(form, owner)
+        End Using
+    End Sub
+
 End Class

@@ -270,4 +270,10 @@ Partial Public Class frmCustomSystem
     Private str42 As String
     Private str43 As String
 
+    Private Sub btnxCompatibilityManager_Click(sender As Object, e As EventArgs) Handles btnxCompatibilityManager.Click
+        Using CompatibleManager As New frmCompatibleManager
+            CompatibleManager.ShowDialog(Me)
+        End Using
+    End Sub
+
 End Class
