@@ -91,12 +91,14 @@ Public Class SecurityDriveProgramTests
     Public Sub RestrictedPrograms_AddRemoveAndSaveWriteDisallowRunAndAnEmptyListRestores()
         Registry.CurrentUser.DeleteSubKeyTree(Explorer, False)
         Dim list As RegistryKey = Registry.CurrentUser.CreateSubKey(Explorer & "\DisallowRun")
-        list.SetValue("1", "first.exe")
-        list.SetValue("2", "second.exe")
+        list.SetValue("1", "second.exe")
+        ' Names that are no number count as 0 and follow each other by name.
+        list.SetValue("b", "first.exe")
+        list.SetValue("a", "zero.exe")
         Using form = OpenForm()
             form.SuperTabControl1.SelectedTab = form.stiRestrictProgram
             Dim tree As AdvTree = form.atRestrictedProgram
-            Assert.Equal({"first.exe", "second.exe"}, tree.Nodes.Select(Function(n) n.Text))
+            Assert.Equal({"zero.exe", "first.exe", "second.exe"}, tree.Nodes.Select(Function(n) n.Text))
             ModalAnswer.FileDialog(NewProgram())
             form.btnXAddRestrictEXE.PerformClick()
             Assert.Equal(NewProgram(), tree.Nodes.Single(Function(n) n.Text = "third.exe").Cells(1).Text)
@@ -105,9 +107,10 @@ Public Class SecurityDriveProgramTests
             form.btnXRemoveRestrictExe.PerformClick()
             form.btnXSaveRestrictExe.PerformClick()
             Assert.Equal(1, Value(Registry.CurrentUser, Explorer, "DisallowRun"))
-            Assert.Equal("second.exe", Value(Registry.CurrentUser, Explorer & "\DisallowRun", "1"))
-            Assert.Equal("third.exe", Value(Registry.CurrentUser, Explorer & "\DisallowRun", "2"))
-            Assert.Null(Value(Registry.CurrentUser, Explorer & "\DisallowRun", "3"))
+            Assert.Equal("first.exe", Value(Registry.CurrentUser, Explorer & "\DisallowRun", "1"))
+            Assert.Equal("second.exe", Value(Registry.CurrentUser, Explorer & "\DisallowRun", "2"))
+            Assert.Equal("third.exe", Value(Registry.CurrentUser, Explorer & "\DisallowRun", "3"))
+            Assert.Null(Value(Registry.CurrentUser, Explorer & "\DisallowRun", "4"))
 
             While tree.Nodes.Count > 0
                 tree.SelectedNode = tree.Nodes(0)

@@ -191,9 +191,12 @@ Namespace Moudle_Function
             End Using
         End Sub
 
-        ''' <summary>A program list: values named 1, 2, 3 ... in the current user's hive.</summary>
+        ''' <summary>
+        ''' A program list: values named 1, 2, 3 ... in the current user's hive, in the order of their
+        ''' numbers; names of the same number (a name that is no number counts as 0) follow each other by name.
+        ''' </summary>
         Private Function ReadList(SubKey As String) As SortedDictionary(Of String, String)
-            Dim List As New SortedDictionary(Of String, String)(Comparer(Of String).Create(Function(a, b) Val(a).CompareTo(Val(b))))
+            Dim List As New SortedDictionary(Of String, String)(Comparer(Of String).Create(Function(a, b) If(Val(a) = Val(b), String.CompareOrdinal(a, b), Val(a).CompareTo(Val(b)))))
             Using Key As RegistryKey = Registry.CurrentUser.OpenSubKey(SubKey)
                 If Key IsNot Nothing Then
                     For Each ValueName As String In Key.GetValueNames()
