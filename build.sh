@@ -20,13 +20,15 @@ test)
     runner="$(dotnet nuget locals global-packages -l | sed 's/^global-packages: //')xunit.runner.console/2.9.3/tools/net48/xunit.console.exe"
     scratch="$(mktemp -d)"
     # The registry the tests touch is their own: Mono keeps HKCU under $HOME and HKLM under MONO_REGISTRY_PATH.
-    export HOME="$scratch/home" MONO_REGISTRY_PATH="$scratch/registry"
-    mkdir -p "$HOME" "$MONO_REGISTRY_PATH"
+    # So are their temp files (TMPDIR).
+    export HOME="$scratch/home" MONO_REGISTRY_PATH="$scratch/registry" TMPDIR="$scratch/tmp"
+    mkdir -p "$HOME" "$MONO_REGISTRY_PATH" "$TMPDIR"
     cd tests/bin/Debug/net48
     diskpart_stand_in
     xvfb-run -a -s "-screen 0 1280x1024x24" mono "$runner" Tests.dll -xml "$scratch/results.xml" -noshadow -parallel none || true
     passed=$(grep -o 'passed="[0-9]*"' "$scratch/results.xml" | head -1 | grep -o '[0-9]*' || echo 0)
     failed=$(grep -o 'failed="[0-9]*"' "$scratch/results.xml" | head -1 | grep -o '[0-9]*' || echo 1)
+    rm -rf "$scratch"
     echo "$passed passed, $failed failed"
     [ "$failed" = 0 ] && [ "$passed" != 0 ]
     ;;

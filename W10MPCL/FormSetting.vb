@@ -29,11 +29,12 @@ Public Module FormSetting
     ''' <summary>
     ''' Shows the wait cursor on the form while busy and the default one after; the control that
     ''' started the work (sender, may be Nothing) is disabled meanwhile so it cannot be clicked twice.
+    ''' Whether it is enabled again afterwards is left to the form's own status code.
     ''' </summary>
     Public Sub WaitCursor(busy As Boolean, form As Form, sender As Object)
         form.Cursor = If(busy, Cursors.WaitCursor, Cursors.Default)
         Dim control As Control = TryCast(sender, Control)
-        If control IsNot Nothing Then control.Enabled = Not busy
+        If busy AndAlso control IsNot Nothing Then control.Enabled = False
     End Sub
 
 End Module

@@ -175,37 +175,50 @@ Public Class SecurityDriveProgramTests
     End Sub
 
     <Fact>
-    Public Sub DiskImmunity_SelectAllImmunizesAndUnimmunizeRemovesTheFolder()
-        Using form = OpenForm()
-            form.SuperTabControl1.SelectedTab = form.stiDiskImmunity
-            Dim tree As AdvTree = form.atDiskImmunity
-            Dim folders As String() = tree.Nodes.Select(Function(n) n.Text + "autorun.inf").ToArray()
-            Try
-                Assert.NotEmpty(folders)
-                Assert.DoesNotContain(tree.Nodes, Function(n) n.Cells(2).Text = "Unknown")
+    Public Sub DiskImmunity_ReplacesTheDrivesAutorunFileWithTheFolderAndUnimmunizeRemovesIt()
+        Dim scratch As String = Directory.CreateDirectory(Path.Combine(Path.GetTempPath(), Path.GetRandomFileName())).FullName
+        Dim image As String = Path.Combine(scratch, "ext4.img"), mount As String = Directory.CreateDirectory(Path.Combine(scratch, "ext4")).FullName
+        Dim autorun As String = Path.Combine(mount, "autorun.inf")
+        File.WriteAllBytes(image, New Byte(4194303) {})
+        RunTool("mkfs.ext4", "-q -F " & image)
+        Dim loopDevice As String = RunTool("losetup", "-f --show " & image)
+        Try
+            RunTool("mount", loopDevice & " " & mount)
+            File.WriteAllText(autorun, "[autorun]")
+            Using form = OpenForm()
+                form.SuperTabControl1.SelectedTab = form.stiDiskImmunity
+                Dim tree As AdvTree = form.atDiskImmunity
+                Dim drive As Node = tree.Nodes.Single(Function(n) n.Text = mount)
+                Assert.Equal("Local Disk", drive.Cells(2).Text)
                 Assert.False(form.btnXImmunize.Enabled)
                 GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(form.cbImmunitySelectAll, {EventArgs.Empty})
                 Assert.True(tree.Nodes.All(Function(n) n.Checked))
+                For Each other As Node In tree.Nodes.Where(Function(n) n IsNot drive)
+                    other.Checked = False
+                Next
                 Assert.True(form.btnXUnimmunition.Enabled)
 
-                ' None of this machine's drives is NTFS, so each is offered the conversion first.
+                ' ext4 is no NTFS, so the drive is offered the conversion first.
                 Using answer As New ModalAnswer(DialogResult.No)
                     form.btnXImmunize.PerformClick()
-                    Assert.Equal(folders.Length, answer.Answered.Count)
+                    Assert.Single(answer.Answered)
                 End Using
-                Assert.All(folders, Sub(f) Assert.True(Directory.Exists(f)))
-                Assert.All(tree.Nodes, Sub(n) Assert.NotNull(n.Cells(4).Images.Image))
+                Assert.True(Directory.Exists(autorun))
+                Assert.NotNull(tree.Nodes.Single(Function(n) n.Text = mount).Cells(4).Images.Image)
+                Assert.False(form.btnXImmunize.Enabled)
 
-                tree.Nodes(0).Checked = True
+                tree.Nodes.Single(Function(n) n.Text = mount).Checked = True
                 form.btnXUnimmunition.PerformClick()
-                Assert.False(Directory.Exists(folders(0)))
-                Assert.Null(tree.Nodes(0).Cells(4).Images.Image)
-            Finally
-                For Each folder As String In folders.Where(AddressOf Directory.Exists)
-                    Directory.Delete(folder)
-                Next
-            End Try
-        End Using
+                Assert.False(Directory.Exists(autorun))
+                Assert.Null(tree.Nodes.Single(Function(n) n.Text = mount).Cells(4).Images.Image)
+                Assert.False(form.btnXImmunize.Enabled)
+                Assert.False(form.btnXUnimmunition.Enabled)
+            End Using
+        Finally
+            RunTool("umount", mount)
+            RunTool("losetup", "-d " & loopDevice)
+            Directory.Delete(scratch, True)
+        End Try
     End Sub
 
     <Fact>

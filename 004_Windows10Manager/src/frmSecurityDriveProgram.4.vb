@@ -443,7 +443,7 @@ Partial Public Class frmSecurityDriveProgram
                         aNode.Cells.Add(New DevComponents.AdvTree.Cell(Format))
 
                         Dim IsCDcell As New DevComponents.AdvTree.Cell
-                        If System.IO.Directory.Exists(DriveName + "autorun.inf") Then
+                        If System.IO.Directory.Exists(Path.Combine(DriveName, "autorun.inf")) Then
                             IsCDcell.Images.Image = MyClsIcon.GetImageFromMyDLLByDPI(42, 16)
                         End If
                         aNode.Cells.Add(IsCDcell)
@@ -505,7 +505,7 @@ Partial Public Class frmSecurityDriveProgram
     ''' done for this drive.
     ''' </summary>
     Private Sub SetDriveAutorun(DriveLetter As String, IsNTFS As Boolean)
-        Dim filename As String = DriveLetter + "autorun.inf"
+        Dim filename As String = Path.Combine(DriveLetter, "autorun.inf")
         If System.IO.File.Exists(filename) Then
             Try
                 IO.File.Delete(filename)

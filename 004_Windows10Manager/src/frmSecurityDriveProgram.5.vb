@@ -168,7 +168,7 @@ Partial Public Class frmSecurityDriveProgram
     ''' </summary>
     Private Sub CreateAutorunFolderAndDenyPermission(DriveLetter As String, IsNTFS As Boolean)
         Try
-            Dim Folder As String = DriveLetter + "autorun.inf"
+            Dim Folder As String = Path.Combine(DriveLetter, "autorun.inf")
             Directory.CreateDirectory(Folder)
             If IsNTFS Then
                 Dim Security As DirectorySecurity = Directory.GetAccessControl(Folder)
@@ -188,7 +188,7 @@ Partial Public Class frmSecurityDriveProgram
         WaitCursor(True, Me, sender)
         For Each Node As Node In atDiskImmunity.Nodes
             If Node.Checked Then
-                Dim Folder As String = Node.Text + "autorun.inf"
+                Dim Folder As String = Path.Combine(Node.Text, "autorun.inf")
                 Try
                     If Directory.Exists(Folder) Then
                         If Node.Cells(3).Text.Trim.ToLower = NtfsFormatName() Then
@@ -227,7 +227,11 @@ Partial Public Class frmSecurityDriveProgram
     End Sub
 
     Private Sub btnXSystemAutoPlay_Click(sender As Object, e As EventArgs) Handles btnXSystemAutoPlay.Click
-        Process.Start("ms-settings:autoplay")
+        Try
+            Process.Start("ms-settings:autoplay")
+        Catch ex As Exception
+            MessageBox.Show(ex.Message)
+        End Try
     End Sub
 #End Region
 
