@@ -38,7 +38,7 @@ Public Class frmAddedStartMenu
         ' stored as 4.
         cbCheckSearched.Location = New Point(cbCheckSearched.Location.X, (panFind.Height - cbCheckSearched.Height) / 2)
 
-        Dim DirectoryNameAllUsers As String = Environment.GetFolderPath(System.Environment.SpecialFolder.StartMenu).ToString
+        Dim DirectoryNameAllUsers As String = Environment.GetFolderPath(System.Environment.SpecialFolder.CommonStartMenu).ToString
         Dim DirectoryNameCurrentUser As String = System.Environment.ExpandEnvironmentVariables("%APPDATA%") & "\Microsoft\Windows\Start Menu\Programs"
 
         SacnAllFiles(DirectoryNameAllUsers, str1)
