@@ -159,6 +159,8 @@ Public Class SecurityDriveProgramTests
                 ' The disk holding the system partition is left out.
                 Assert.DoesNotContain(form.atDiskWP.Nodes, Function(n) n.Cells(1).Text.Split(","c).Contains(W10MPCL.KnownFolder.Folder_SystemPartitionWithColon))
                 Dim disk As Node = form.atDiskWP.Nodes.Single(Function(n) n.Cells(2).Text = Path.GetFileName(loopDevice))
+                ' Its Tag, the number the diskpart script selects, is the disk's own number.
+                Assert.Equal("\\.\PHYSICALDRIVE" & disk.Tag.ToString, disk.Text)
                 form.atDiskWP.SelectedNode = disk
                 form.btnXEnableDiskWriteProtecion.PerformClick()
                 Assert.Equal({"select disk " & disk.Tag.ToString, "attributes disk set readonly"}, File.ReadAllLines(script))

@@ -77,14 +77,14 @@ Module BCD
                             If strResult.Contains("--------") Then
                                 '当前已经读到Windows启动管理器分区，开始记录信息
                                 While strResult <> ""
-                                    If strResult.StartsWith("标识符") Then
+                                    If strResult.StartsWith("默认") Then
                                         ' The value kept is "{" plus the rest of the line, e.g.
-                                        ' "标识符  {abc}" gives "{abc}".
+                                        ' "默认  {abc}" gives "{abc}".
                                         Dim arrTimeout() As String = strResult.Split("{"c)
                                         If arrTimeout.Length > 1 Then
                                             strCurrentDefaultIdentifier = "{" & arrTimeout(1).Trim
                                         End If
-                                        'Generally "{9dea862c-5cdd-4e70-acc1-f32b344d4795}"
+                                        'Generally "{current}"
                                     ElseIf strResult.StartsWith("超时") Then
                                         ' The number after the label becomes the timeout, e.g. "超时
                                         ' 30" gives 30.
@@ -176,8 +176,9 @@ Module BCD
 
                                 Dim objComboBox As DevComponents.DotNetBar.Controls.ComboBoxEx = CType(CreateNewComboBox(), DevComponents.DotNetBar.Controls.ComboBoxEx)
                                 ' Invariant culture makes "6.1" parse as 6.1 whatever the user's
-                                ' decimal separator is.
-                                Dim dblOS As Single = Single.Parse(strOS, Globalization.NumberFormatInfo.InvariantInfo)
+                                ' decimal separator is. An unknown version stays 0.
+                                Dim dblOS As Single
+                                Single.TryParse(strOS, Globalization.NumberStyles.Float, Globalization.NumberFormatInfo.InvariantInfo, dblOS)
                                 ' Index 0 (str1) is chosen only for a Standard policy on versions
                                 ' above 6.1, so Windows 7 (6.1) always shows index 1 (str2).
                                 If strBootMenuPolicy <> "" AndAlso strBootMenuPolicy.Contains("Standard") AndAlso dblOS > 6.1 Then 'GUI Boot
@@ -353,20 +354,25 @@ Module BCD
                 Dim pro As New Process()
                 pro.StartInfo.UseShellExecute = False
                 pro.StartInfo.CreateNoWindow = True
+                pro.StartInfo.RedirectStandardOutput = True
                 pro.StartInfo.FileName = BcdeditFile
-                pro.StartInfo.Arguments = "/create /d " & Caption & " /application bootsector"
+                pro.StartInfo.Arguments = "/create /d """ & Replace(Caption, """", "") & """ /application bootsector"
+                pro.Start()
+                ' The new entry's identifier is the braced one bcdedit prints; without one the
+                ' Split below throws and no further settings are made.
+                Dim strResult As String = pro.StandardOutput.ReadToEnd()
+                pro.WaitForExit(ProcessWaitMS)
+                Dim strNewID As String = "{" & strResult.Split("{"c)(1).Split("}"c)(0) & "}"
+
+                pro.StartInfo.Arguments = "/set " & strNewID & " device partition=" & PartitionWithColon
                 pro.Start()
                 pro.WaitForExit(ProcessWaitMS)
 
-                pro.StartInfo.Arguments = "/set {current} device partition=" & PartitionWithColon
+                pro.StartInfo.Arguments = "/set " & strNewID & " path \ntldr"
                 pro.Start()
                 pro.WaitForExit(ProcessWaitMS)
 
-                pro.StartInfo.Arguments = "/set {current} path \ntldr"
-                pro.Start()
-                pro.WaitForExit(ProcessWaitMS)
-
-                pro.StartInfo.Arguments = "/displayorder {current} /addlast"
+                pro.StartInfo.Arguments = "/displayorder " & strNewID & " /addlast"
                 pro.Start()
                 pro.WaitForExit(ProcessWaitMS)
             Catch ex As Exception
@@ -381,7 +387,7 @@ Module BCD
                 pro.StartInfo.RedirectStandardOutput = True
                 pro.StartInfo.CreateNoWindow = True
                 pro.StartInfo.FileName = BcdeditFile
-                pro.StartInfo.Arguments = "/create /d " & Caption & " /application osloader"
+                pro.StartInfo.Arguments = "/create /d """ & Replace(Caption, """", "") & """ /application osloader"
                 pro.Start()
                 pro.WaitForExit()
                 Dim sr As StreamReader = pro.StandardOutput

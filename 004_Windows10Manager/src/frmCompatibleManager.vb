@@ -37,7 +37,7 @@ Public Class frmCompatibleManager
 
             Dim strColumnEXEName As String = "Program"
             W10MPCL.MultiLanguage.StringUpdateLangText(strColumnEXEName, 153)
-            chEXEFile.Text = "键值" & strColumnEXEName
+            chEXEFile.Text = strColumnEXEName
 
             W10MPCL.MultiLanguage.ComponentUpdateLangText(chCompatibility, 2233)
             W10MPCL.MultiLanguage.ComponentUpdateLangText(btnXAdd, 87)
@@ -124,6 +124,7 @@ Public Class frmCompatibleManager
                     atCompatibilityManager.Nodes.Add(ValueNode)
 
                 Next
+                Key.Close()
             End If
         Catch ex As Exception
 
@@ -134,9 +135,16 @@ Public Class frmCompatibleManager
         Return True
     End Function
     Private Sub AddCompatibleUAC(ByVal ValueName As String)
-        ' The same flag text is put in the new node's cell so the list matches the registry
-        ' without reloading it.
-        MyClsREG_SZ.SetRegValue(Registry.CurrentUser, "Software\Microsoft\Windows NT\CurrentVersion\AppCompatFlags\Layers\", ValueName, "~ RUNASADMIN")
+        ' The admin flag joins the program's other flags, and the same flag text is put in its
+        ' node's cell, which replaces a node already listed for it, so the list matches the
+        ' registry without reloading it.
+        Dim Flags As String = "~ RUNASADMIN"
+        Using Key As RegistryKey = Registry.CurrentUser.OpenSubKey("Software\Microsoft\Windows NT\CurrentVersion\AppCompatFlags\Layers\")
+            Dim OldFlags As String = If(Key Is Nothing, "", Key.GetValue(ValueName, "").ToString)
+            If OldFlags.Contains("RUNASADMIN") Then Flags = OldFlags Else If OldFlags <> "" Then Flags = OldFlags & " RUNASADMIN"
+        End Using
+        MyClsREG_SZ.SetRegValue(Registry.CurrentUser, "Software\Microsoft\Windows NT\CurrentVersion\AppCompatFlags\Layers\", ValueName, Flags)
+        atCompatibilityManager.Nodes.Cast(Of Node).FirstOrDefault(Function(n) String.Equals(n.Text, ValueName, StringComparison.OrdinalIgnoreCase))?.Remove()
 
         Dim Node As New Node(ValueName)
         '将图片存储到Node的Image属性中
@@ -145,7 +153,7 @@ Public Class frmCompatibleManager
             Node.Image = Icon.ToBitmap
         End If
 
-        Node.Cells.Add(New Cell("~ RUNASADMIN"))
+        Node.Cells.Add(New Cell(Flags))
 
         DPI.SetAdvTreeNodeHeight(Node)
         '将Node添加到AdvTree节点集中
