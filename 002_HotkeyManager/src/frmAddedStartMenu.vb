@@ -2,7 +2,6 @@ Imports W10MPCL
 Imports W10MPCL.MultiLanguage
 Imports W10MPCL.StartMenuManager
 Imports W10MPCL.Shortcut
-Imports W10MPCL.SetApplicationName
 Imports W10MPCL.FormSetting
 Imports W10MPCL.SetListView
 Imports W10MPCL.ListViewItemSorter
@@ -13,8 +12,8 @@ Public Class frmAddedStartMenu
 
     Dim objfrmInit As Form
 
-    Private str1 As String = "All Users"
-    Private str2 As String = "Current User"
+    Private strAllUsers As String = "All Users"
+    Private strCurrentUser As String = "Current User"
 
     Private Sub frmAddedStartMenu_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         ' The form stays hidden during the blocking scan. DoEvents lets the splash form paint
@@ -38,11 +37,11 @@ Public Class frmAddedStartMenu
         ' stored as 4.
         cbCheckSearched.Location = New Point(cbCheckSearched.Location.X, (panFind.Height - cbCheckSearched.Height) / 2)
 
-        Dim DirectoryNameAllUsers As String = Environment.GetFolderPath(System.Environment.SpecialFolder.CommonStartMenu).ToString
+        Dim DirectoryNameAllUsers As String = Environment.GetFolderPath(System.Environment.SpecialFolder.CommonStartMenu)
         Dim DirectoryNameCurrentUser As String = System.Environment.ExpandEnvironmentVariables("%APPDATA%") & "\Microsoft\Windows\Start Menu\Programs"
 
-        SacnAllFiles(DirectoryNameAllUsers, str1)
-        SacnAllFiles(DirectoryNameCurrentUser, str2)
+        ScanAllFiles(DirectoryNameAllUsers, strAllUsers)
+        ScanAllFiles(DirectoryNameCurrentUser, strCurrentUser)
 
         SetControlStatus(livAddedStartMenu)
 
@@ -57,9 +56,10 @@ Public Class frmAddedStartMenu
             Exit Sub
         End If
 
-        ' str1 and str2 are stored in every row, so they must be translated before the scan runs.
-        StringUpdateLangText(str1, 111)
-        StringUpdateLangText(str2, 112)
+        ' strAllUsers and strCurrentUser are stored in every row, so they must be translated before
+        ' the scan runs.
+        StringUpdateLangText(strAllUsers, 111)
+        StringUpdateLangText(strCurrentUser, 112)
 
         ComponentUpdateLangText(Me, 51)
         ComponentUpdateLangText(chName, 6)
@@ -80,7 +80,7 @@ Public Class frmAddedStartMenu
         cbCheckSearched.Location = New Point(cbCheckSearched.Location.X, (panFind.Height - cbCheckSearched.Height) / 2)
 
         ' Changing ImageSize discards images already in the list, so this must run before
-        ' SacnAllFiles adds icons. At a 1.5 scale, 16x16 becomes 24x24.
+        ' ScanAllFiles adds icons. At a 1.5 scale, 16x16 becomes 24x24.
         ImageList1.ImageSize = New Size(ImageList1.ImageSize.Width * objDPIScale, ImageList1.ImageSize.Height * objDPIScale)
 
         SetListViewColumnWidth(livAddedStartMenu)
@@ -90,14 +90,14 @@ Public Class frmAddedStartMenu
     ''' Walks subfolders recursively. An unreadable folder ends the scan of that folder only, and a
     ''' failing shortcut skips just that file.
     ''' </summary>
-    Private Sub SacnAllFiles(DirectoryName As String, UserType As String)
+    Private Sub ScanAllFiles(DirectoryName As String, UserType As String)
         Try
             Dim RootFileSystemInfos As New System.IO.DirectoryInfo(DirectoryName)
             Dim FileSystemInfos As System.IO.FileSystemInfo() = RootFileSystemInfos.GetFileSystemInfos()
 
             For Each FileSystemInfo As System.IO.FileSystemInfo In FileSystemInfos
                 If TypeOf FileSystemInfo Is System.IO.DirectoryInfo Then
-                    SacnAllFiles(FileSystemInfo.FullName, UserType)
+                    ScanAllFiles(FileSystemInfo.FullName, UserType)
                 ElseIf TypeOf FileSystemInfo Is System.IO.FileInfo Then
                     Try
                         If System.IO.Path.GetExtension(FileSystemInfo.FullName).ToLower = ".lnk" Then
@@ -115,7 +115,7 @@ Public Class frmAddedStartMenu
                                 str(3) = UserType
                                 str(4) = Shortcut.Arguments
                                 str(5) = Shortcut.IconPath
-                                str(6) = (Shortcut.IconIndex)
+                                str(6) = Shortcut.IconIndex
 
                                 Dim lvt As New ListViewItem(str)
 
@@ -201,10 +201,10 @@ Public Class frmAddedStartMenu
         ' Stopped first so one pause gives one search.
         TimerFindText.Stop()
 
-        lblFound.Text = GetMatchedListViewItemCount(livAddedStartMenu, txtFind.Text, New Byte(0) {})
+        lblFound.Text = GetMatchedListViewItemCount(livAddedStartMenu, txtFind.Text, New Byte() {0})
     End Sub
 
-    Private Sub chbCheckSearched_CheckedChanged(sender As Object, e As EventArgs) Handles cbCheckSearched.CheckedChanged
+    Private Sub cbCheckSearched_CheckedChanged(sender As Object, e As EventArgs) Handles cbCheckSearched.CheckedChanged
         SelectMatchedListViewItems(livAddedStartMenu, cbCheckSearched.Checked, False)
     End Sub
 End Class
