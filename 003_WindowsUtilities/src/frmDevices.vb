@@ -45,7 +45,7 @@ Partial Public Class frmDevices
         DeviceIcons.ImageSize = New Size(CInt(DeviceIcons.ImageSize.Width * dpi), CInt(DeviceIcons.ImageSize.Height * dpi))
 
     End Sub
-    Private Sub frmDevices_DoubleClick(sender As Object, e As EventArgs) Handles DeviceList.DoubleClick
+    Private Sub livDevice_DoubleClick(sender As Object, e As EventArgs) Handles DeviceList.DoubleClick
         Me.Cursor = Cursors.WaitCursor
         ' The cast is valid because this handler is wired only to DeviceList.
         AppHelper.ListViewItem_DoubleClick(CType(sender, ListView))

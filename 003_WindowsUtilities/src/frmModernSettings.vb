@@ -6,7 +6,7 @@ Imports W10MPCL
 
 Public Class frmModernSettings
 
-    Private Sub Form3_Load(sender As Object, e As EventArgs) Handles Me.Load
+    Private Sub frmModernSettings_Load(sender As Object, e As EventArgs) Handles Me.Load
         ControlsDPIScale()
 
         AppHelper.ApplyOptionsToListView(AppList)
