@@ -11,23 +11,23 @@ Public Class frmCompatibleManager
 
 #Region "********************全局变量********************"
     'MultiLanguaged字符串
-    Dim str1 As String = "Total"
-    Dim str2 As String = "If you don't set permissions requirements, the default is ""TRUE"""
-    Dim str3 As String = "Executable Files("
-    Dim str4 As String = "*.exe"
+    Dim strTotal As String = "Total"
+    Dim strHelpTip As String = "If you don't set permissions requirements, the default is ""TRUE"""
+    Dim strExecutableFiles As String = "Executable Files("
+    Dim strExeFilter As String = "*.exe"
 #End Region
 
 #Region "********************窗体加载********************"
-    Private Sub frmCompatibleUAC_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmCompatibleManager_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         FormSetting.SetFormAllControlsFontSize(Me)
         MultiLanguage()
         SetDPIScale()
-        ' Runs after MultiLanguage so the count label below uses the translated str1.
+        ' Runs after MultiLanguage so the count label below uses the translated strTotal.
         GetCompatibleUAC()
-        lblTotalTip.Text = str1 & ": " & atCompatibilityManager.Nodes.Count
+        lblTotalTip.Text = strTotal & ": " & atCompatibilityManager.Nodes.Count
         pbHelp.Image = questionIcon
         BalloonTip1.SetBalloonCaption(pbHelp, Me.Text)
-        BalloonTip1.SetBalloonText(pbHelp, str2)
+        BalloonTip1.SetBalloonText(pbHelp, strHelpTip)
         AddHandler BalloonTip1.BalloonDisplaying, AddressOf ShowHelpTip.BalloonTip_BalloonDisplaying
     End Sub
     Private Sub MultiLanguage()
@@ -43,10 +43,10 @@ Public Class frmCompatibleManager
             W10MPCL.MultiLanguage.ComponentUpdateLangText(btnXAdd, 87)
             W10MPCL.MultiLanguage.ComponentUpdateLangText(btnXDelete, 89)
 
-            W10MPCL.MultiLanguage.StringUpdateLangText(str1, 24)
-            W10MPCL.MultiLanguage.StringUpdateLangText(str2, 2462)
-            W10MPCL.MultiLanguage.StringUpdateLangText(str3, 100)
-            W10MPCL.MultiLanguage.StringUpdateLangText(str4, 13)
+            W10MPCL.MultiLanguage.StringUpdateLangText(strTotal, 24)
+            W10MPCL.MultiLanguage.StringUpdateLangText(strHelpTip, 2462)
+            W10MPCL.MultiLanguage.StringUpdateLangText(strExecutableFiles, 100)
+            W10MPCL.MultiLanguage.StringUpdateLangText(strExeFilter, 13)
         End If
     End Sub
     Private Sub SetDPIScale()
@@ -59,22 +59,21 @@ Public Class frmCompatibleManager
     Private Sub btnXDelete_Click(sender As Object, e As EventArgs) Handles btnXDelete.Click
         ' The delete button is only enabled while a visible node is selected. Node text is the
         ' value name, the full path.
-        Dim s As String = atCompatibilityManager.SelectedNode.Text
         ' DeleteCompatibleUAC always returns True, so the node is always removed here.
-        If DeleteCompatibleUAC(s) = True Then
+        If DeleteCompatibleUAC(atCompatibilityManager.SelectedNode.Text) = True Then
             atCompatibilityManager.SelectedNode.Remove()
-            lblTotalTip.Text = str1 & ": " & atCompatibilityManager.Nodes.Count
+            lblTotalTip.Text = strTotal & ": " & atCompatibilityManager.Nodes.Count
         End If
     End Sub
     Private Sub btnXAdd_Click(sender As Object, e As EventArgs) Handles btnXAdd.Click
         ' With the English strings this gives "Executable Files(*.exe)|*.exe".
-        OpenFileDialog1.Filter = str3 & str4 & ")|" & str4
-        OpenFileDialog1.InitialDirectory = System.Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles).ToString
+        OpenFileDialog1.Filter = strExecutableFiles & strExeFilter & ")|" & strExeFilter
+        OpenFileDialog1.InitialDirectory = System.Environment.GetFolderPath(Environment.SpecialFolder.ProgramFiles)
         ' Clears the designer's default name "OpenFileDialog1" so the box starts empty.
         OpenFileDialog1.FileName = ""
         If OpenFileDialog1.ShowDialog() = Windows.Forms.DialogResult.OK Then
             AddCompatibleUAC(OpenFileDialog1.FileName)
-            lblTotalTip.Text = str1 & ": " & atCompatibilityManager.Nodes.Count
+            lblTotalTip.Text = strTotal & ": " & atCompatibilityManager.Nodes.Count
         End If
     End Sub
     Private Sub atCompatibilityManager_SelectedIndexChanged(sender As Object, e As EventArgs) Handles atCompatibilityManager.SelectedIndexChanged
