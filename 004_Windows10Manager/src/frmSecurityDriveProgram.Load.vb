@@ -10,10 +10,10 @@ Partial Public Class frmSecurityDriveProgram
 
     ''' <summary>
     ''' Translation runs first because the help-tip captions below copy the texts of gbHideDrive,
-    ''' gbDiskWriteProtection, gbRestrictEXE, gbRunEXE and stiDiskImmunity, and str2 to str6 are
+    ''' gbDiskWriteProtection, gbRestrictEXE, gbRunEXE and stiDiskImmunity, and the help texts are
     ''' filled in by MultiLanguage; in the reverse order the tips would show untranslated captions.
     ''' </summary>
-    Private Sub frmSecDrvProgram_Load(sender As Object, e As EventArgs) Handles MyBase.Load
+    Private Sub frmSecurityDriveProgram_Load(sender As Object, e As EventArgs) Handles MyBase.Load
 
         MultiLanguage()
         SetDPIScale()
@@ -29,23 +29,23 @@ Partial Public Class frmSecurityDriveProgram
 
         pbHideRestrictDriveHelp.Image = questionIcon
         BalloonTip1.SetBalloonCaption(pbHideRestrictDriveHelp, gbHideDrive.Text)
-        BalloonTip1.SetBalloonText(pbHideRestrictDriveHelp, str2)
+        BalloonTip1.SetBalloonText(pbHideRestrictDriveHelp, strHideDriveHelp)
 
         pbDiskWriteProtection.Image = questionIcon
         BalloonTip1.SetBalloonCaption(pbDiskWriteProtection, gbDiskWriteProtection.Text)
-        BalloonTip1.SetBalloonText(pbDiskWriteProtection, str3)
+        BalloonTip1.SetBalloonText(pbDiskWriteProtection, strDiskWriteProtectionHelp)
 
         pbRestrictAppHelp.Image = questionIcon
         BalloonTip1.SetBalloonCaption(pbRestrictAppHelp, gbRestrictEXE.Text)
-        BalloonTip1.SetBalloonText(pbRestrictAppHelp, str4)
+        BalloonTip1.SetBalloonText(pbRestrictAppHelp, strRestrictAppHelp)
 
         pbAppCanRunHelp.Image = questionIcon
         BalloonTip1.SetBalloonCaption(pbAppCanRunHelp, gbRunEXE.Text)
-        BalloonTip1.SetBalloonText(pbAppCanRunHelp, str5)
+        BalloonTip1.SetBalloonText(pbAppCanRunHelp, strAppCanRunHelp)
 
         pbImmunityHelp.Image = questionIcon
         BalloonTip1.SetBalloonCaption(pbImmunityHelp, stiDiskImmunity.Text)
-        BalloonTip1.SetBalloonText(pbImmunityHelp, str6)
+        BalloonTip1.SetBalloonText(pbImmunityHelp, strImmunityHelp)
 
         ' The handler is attached only after every caption and text has been set, and only once
         ' per Load, so each help tip is handled a single time.
@@ -143,11 +143,11 @@ Partial Public Class frmSecurityDriveProgram
         ComponentUpdateLangText(btnXUnimmunition, 2300)
 
         'Help info
-        StringUpdateLangText(str2, 2301)
-        StringUpdateLangText(str3, 2302)
-        StringUpdateLangText(str4, 2303)
-        StringUpdateLangText(str5, 2304)
-        StringUpdateLangText(str6, 2305)
+        StringUpdateLangText(strHideDriveHelp, 2301)
+        StringUpdateLangText(strDiskWriteProtectionHelp, 2302)
+        StringUpdateLangText(strRestrictAppHelp, 2303)
+        StringUpdateLangText(strAppCanRunHelp, 2304)
+        StringUpdateLangText(strImmunityHelp, 2305)
 
         StringUpdateLangText(str7, 2306)
         StringUpdateLangText(str8, 2307)
@@ -158,9 +158,9 @@ Partial Public Class frmSecurityDriveProgram
 
         StringUpdateLangText(str12, 2310)
         StringUpdateLangText(str13, 2244)
-        StringUpdateLangText(str14, 1508)
-        StringUpdateLangText(str16, 2311)
-        StringUpdateLangText(str17, 2287)
+        StringUpdateLangText(strDenyExecute, 1508)
+        StringUpdateLangText(strDenyRead, 2311)
+        StringUpdateLangText(strDenyWrite, 2287)
 
         StringUpdateLangText(str18, 439)
         StringUpdateLangText(str19, 2312)

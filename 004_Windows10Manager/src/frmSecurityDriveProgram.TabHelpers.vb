@@ -49,15 +49,15 @@ Partial Public Class frmSecurityDriveProgram
 
 #Region "********************可移动存储********************"
     Private Function FirstPermissionText() As String
-        Return str16
+        Return strDenyRead
     End Function
 
     Private Function SecondPermissionText() As String
-        Return str17
+        Return strDenyWrite
     End Function
 
     Private Function ThirdPermissionText() As String
-        Return str14
+        Return strDenyExecute
     End Function
 
     Private Function FirstPermissionValueName() As String

@@ -4,7 +4,6 @@ Imports System.IO
 Imports System.Management
 Imports W10MPCL
 Imports Microsoft.Win32
-Imports Microsoft.Win32.TaskScheduler
 Imports System.Security.AccessControl
 Imports DevComponents.AdvTree
 
@@ -12,17 +11,17 @@ Partial Public Class frmSecurityDriveProgram
     Inherits System.Windows.Forms.Form
 
     Private Sub InitNoDrivesAndNoViewOnDrive()
-        ' Every letter from C to Z (90 is "Z") gets a row whether or not a drive exists there, so
+        ' Every letter from C to Z gets a row whether or not a drive exists there, so
         ' hiding can be set up ahead for letters not yet mounted.
-        For i As Byte = CByte(Asc("C")) To 90
+        For i As Byte = CByte(Asc("C")) To CByte(Asc("Z"))
             Dim path As String = Chr(i) + DriveRootSuffix()
             Dim DriveName = GetVolumeLabel(path)
-            Dim fileICO2 = MyClsIcon.GetFileFolderDefaultIcon(path, MyClsIcon.IconSize.Small)
-            If fileICO2 Is Nothing Then
-                fileICO2 = MyClsIcon.GetSystemNullIconByDPI(16)
+            Dim DriveIcon = MyClsIcon.GetFileFolderDefaultIcon(path, MyClsIcon.IconSize.Small)
+            If DriveIcon Is Nothing Then
+                DriveIcon = MyClsIcon.GetSystemNullIconByDPI(16)
             End If
             Dim aNode As New Node(path)
-            aNode.Image = fileICO2.ToBitmap
+            aNode.Image = DriveIcon.ToBitmap
             aNode.Cells.Add(New DevComponents.AdvTree.Cell(DriveName))
             ' An upper bound of 3 gives four cells, one switch per option column after the label.
             Dim bCell(3) As DevComponents.AdvTree.Cell
@@ -37,7 +36,7 @@ Partial Public Class frmSecurityDriveProgram
                 aNode.Cells.Add(bCell(j))
             Next
             SetAdvTreeNodeHeight(aNode)
-            Dim a As Integer = atHideDrive.Nodes.Add(aNode)
+            atHideDrive.Nodes.Add(aNode)
         Next
         ' Stored settings are applied only after all rows exist, since they are matched against
         ' the rows already in the tree.
@@ -72,41 +71,40 @@ Partial Public Class frmSecurityDriveProgram
     ''' the scan.
     ''' </summary>
     Private Sub InitDiskWriteProtection()
-        Dim words = objWMI.InstancesOf(DiskDriveClassName())
-        For Each word As Object In words
+        Dim disks = objWMI.InstancesOf(DiskDriveClassName())
+        For Each disk As Object In disks
             Try
-                Dim id As String = word.DeviceId.ToString
+                Dim id As String = disk.DeviceId.ToString
 
-                Dim diskLetter = DetectHardwares.GetLogicalDiskFromWin32_DiskDrive_ToUpper(word.Name.ToString)
+                Dim diskLetter = DetectHardwares.GetLogicalDiskFromWin32_DiskDrive_ToUpper(disk.Name.ToString)
                 ' The disk holding the system partition is never listed, so it cannot be made
                 ' read-only from here.
                 If diskLetter.Contains(KnownFolder.Folder_SystemPartitionWithColon) Then
                     Continue For
                 End If
 
-                Dim strTemp As String = ""
+                Dim logicalName As String = ""
                 ' Joins the letters with ", ", so {"D:", "E:"} shows as "D:, E:".
-                For Each i As String In diskLetter
+                For Each letter As String In diskLetter
 
-                    If strTemp = "" Then
-                        strTemp = i
+                    If logicalName = "" Then
+                        logicalName = letter
                     Else
-                        strTemp += ", " + i
+                        logicalName += ", " + letter
                     End If
                 Next
-                Dim logicalName As String = strTemp
 
-                Dim model As String = word.Model.ToString
+                Dim model As String = disk.Model.ToString
                 ' FormatBytes yields the number and the unit as separate parts, joined here, so
                 ' 500107862016 bytes comes out as number plus unit in one string.
-                Dim size As String = FormatUnit.FormatBytes(CLng(word.Size))(0) + FormatUnit.FormatBytes(CLng(word.Size))(1)
+                Dim size As String = FormatUnit.FormatBytes(CLng(disk.Size))(0) + FormatUnit.FormatBytes(CLng(disk.Size))(1)
                 Dim dev As New Node(id)
                 dev.Cells.Add(New DevComponents.AdvTree.Cell(logicalName))
                 dev.Cells.Add(New DevComponents.AdvTree.Cell(model))
                 dev.Cells.Add(New DevComponents.AdvTree.Cell(size))
                 ' The Tag is what the enable and restore buttons hand to SetDiskReadOnly as the
                 ' disk number for the diskpart script.
-                dev.Tag = word.Index.ToString
+                dev.Tag = disk.Index.ToString
                 SetAdvTreeNodeHeight(dev)
                 atDiskWP.Nodes.Add(dev)
             Catch ex As Exception
@@ -145,7 +143,7 @@ Partial Public Class frmSecurityDriveProgram
             Dim myStream As StreamReader = myProcess.StandardOutput
             ' The output is only drained here; nothing reads or checks its contents.
             Do While Not myStream.EndOfStream
-                Dim strContent = myStream.ReadLine()
+                myStream.ReadLine()
             Loop
             myStream.Close()
             myProcess.Close()
@@ -239,22 +237,18 @@ Partial Public Class frmSecurityDriveProgram
         Try
             CheckBoxComboBoxName.CheckBoxProperties.AutoEllipsis = True
             CheckBoxComboBoxName.Tag = ClassID
-            Dim strComName As String = ""
             With objMyClsSysSecurity
-                strComName = FirstPermissionText()
                 ' Items.Add returns the new index, which is also the index into CheckBoxItems. The
                 ' item Tag keeps the registry value name used when saving.
-                Dim a = CheckBoxComboBoxName.Items.Add(strComName)
+                Dim a = CheckBoxComboBoxName.Items.Add(FirstPermissionText())
                 CheckBoxComboBoxName.CheckBoxItems(a).Tag = FirstPermissionValueName()
                 CheckBoxComboBoxName.CheckBoxItems(a).Checked = .ReadRegistry(Registry.LocalMachine, ClassID, FirstPermissionValueName())
 
-                strComName = SecondPermissionText()
-                Dim b = CheckBoxComboBoxName.Items.Add(strComName)
+                Dim b = CheckBoxComboBoxName.Items.Add(SecondPermissionText())
                 CheckBoxComboBoxName.CheckBoxItems(b).Tag = SecondPermissionValueName()
                 CheckBoxComboBoxName.CheckBoxItems(b).Checked = .ReadRegistry(Registry.LocalMachine, ClassID, SecondPermissionValueName())
 
-                strComName = ThirdPermissionText()
-                Dim c = CheckBoxComboBoxName.Items.Add(strComName)
+                Dim c = CheckBoxComboBoxName.Items.Add(ThirdPermissionText())
                 CheckBoxComboBoxName.CheckBoxItems(c).Tag = ThirdPermissionValueName()
                 CheckBoxComboBoxName.CheckBoxItems(c).Checked = .ReadRegistry(Registry.LocalMachine, ClassID, ThirdPermissionValueName())
             End With
@@ -303,7 +297,6 @@ Partial Public Class frmSecurityDriveProgram
             DeselectAllCheckBoxComboBoxs()
             ' The save handler does not use its arguments, so it can be called with Nothing.
             btnXSaveRemovableStorage_Click(Nothing, Nothing)
-        Else : Exit Sub
         End If
     End Sub
 
@@ -404,7 +397,7 @@ Partial Public Class frmSecurityDriveProgram
         RefreshSettings.AskToRestartExplorer()
     End Sub
 
-    Private Sub dgvxPCR_SelectionChanged(sender As Object, e As EventArgs) Handles atProgramRun.SelectedIndexChanged
+    Private Sub atProgramRun_SelectionChanged(sender As Object, e As EventArgs) Handles atProgramRun.SelectedIndexChanged
         SetControlStatusPCR()
     End Sub
 
@@ -432,9 +425,9 @@ Partial Public Class frmSecurityDriveProgram
                         Dim VolumeLabel = Drive.VolumeLabel
                         Dim vType = TransferTypeName(Drive.DriveType.ToString())
                         Dim Format As String = Drive.DriveFormat
-                        Dim fileICO2 = MyClsIcon.GetFileFolderDefaultIcon(DriveName, MyClsIcon.IconSize.Small)
-                        If fileICO2 Is Nothing Then
-                            fileICO2 = MyClsIcon.GetSystemNullIconByDPI(16)
+                        Dim DriveIcon = MyClsIcon.GetFileFolderDefaultIcon(DriveName, MyClsIcon.IconSize.Small)
+                        If DriveIcon Is Nothing Then
+                            DriveIcon = MyClsIcon.GetSystemNullIconByDPI(16)
                         End If
                         Dim aNode As New Node(DriveName)
 
@@ -442,14 +435,14 @@ Partial Public Class frmSecurityDriveProgram
                         aNode.Cells.Add(New DevComponents.AdvTree.Cell(vType))
                         aNode.Cells.Add(New DevComponents.AdvTree.Cell(Format))
 
-                        Dim IsCDcell As New DevComponents.AdvTree.Cell
+                        Dim ImmunizedCell As New DevComponents.AdvTree.Cell
                         If System.IO.Directory.Exists(Path.Combine(DriveName, "autorun.inf")) Then
-                            IsCDcell.Images.Image = MyClsIcon.GetImageFromMyDLLByDPI(42, 16)
+                            ImmunizedCell.Images.Image = MyClsIcon.GetImageFromMyDLLByDPI(42, 16)
                         End If
-                        aNode.Cells.Add(IsCDcell)
+                        aNode.Cells.Add(ImmunizedCell)
 
                         aNode.CheckBoxVisible = True
-                        aNode.Image = fileICO2.ToBitmap
+                        aNode.Image = DriveIcon.ToBitmap
                         SetAdvTreeNodeHeight(aNode)
                         atDiskImmunity.Nodes.Add(aNode)
                     End If

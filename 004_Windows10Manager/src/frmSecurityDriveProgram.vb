@@ -1,12 +1,10 @@
 Imports DevComponents.DotNetBar
 Imports W10MPCL
-Imports Microsoft.Win32.TaskScheduler
 Imports System.ServiceProcess
 Imports System.Security.Principal
 Imports DevComponents.AdvTree
 Imports Microsoft.Win32
 Imports DevComponents.DotNetBar.Controls
-Imports DevComponents.Editors
 
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()>
 Partial Public Class frmSecurityDriveProgram
@@ -53,11 +51,11 @@ Partial Public Class frmSecurityDriveProgram
     ''' These texts are ordinary per-instance fields, not constants, so they can be replaced at run
     ''' time before they are shown.
     ''' </summary>
-    Private str2 As String = "Hide all drives"
-    Private str3 As String = "Prevent access to drives via My Computer"
-    Private str4 As String = "Prevent all drives updates"
-    Private str5 As String = "Prevent access to Removable Storage Devices"
-    Private str6 As String = "Prevent access Run Executable from USB Storage"
+    Private strHideDriveHelp As String = "Hide all drives"
+    Private strDiskWriteProtectionHelp As String = "Prevent access to drives via My Computer"
+    Private strRestrictAppHelp As String = "Prevent all drives updates"
+    Private strAppCanRunHelp As String = "Prevent access to Removable Storage Devices"
+    Private strImmunityHelp As String = "Prevent access Run Executable from USB Storage"
     ''' <summary>
     ''' str7 through str11 are plain names, unlike the sentence-style texts around them.
     ''' </summary>
@@ -68,9 +66,9 @@ Partial Public Class frmSecurityDriveProgram
     Private str11 As String = "NoSaveSettings"
     Private str12 As String = "Removable Disks: Deny Write Access"
     Private str13 As String = "Removable Disks: Deny Read Access"
-    Private str14 As String = "Deny Execute Access"
-    Private str16 As String = "Deny Read Ariutecture"
-    Private str17 As String = "Deny Write Access"
+    Private strDenyExecute As String = "Deny Execute Access"
+    Private strDenyRead As String = "Deny Read Ariutecture"
+    Private strDenyWrite As String = "Deny Write Access"
     Private str18 As String = "Removable Disks: Deny Write Pernission"
     Private str19 As String = "Removable Disks: Deny Read Pernission"
     Private str20 As String = "Disabled"
