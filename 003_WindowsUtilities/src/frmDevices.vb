@@ -47,7 +47,6 @@ Partial Public Class frmDevices
     End Sub
     Private Sub livDevice_DoubleClick(sender As Object, e As EventArgs) Handles DeviceList.DoubleClick
         Me.Cursor = Cursors.WaitCursor
-        ' The cast is valid because this handler is wired only to DeviceList.
         AppHelper.ListViewItem_DoubleClick(CType(sender, ListView))
         Me.Cursor = Cursors.Default
 

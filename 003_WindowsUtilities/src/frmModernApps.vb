@@ -48,15 +48,10 @@ Public Class frmModernApps
       Me.Images.ImageSize = New System.Drawing.Size(CInt(Me.Images.ImageSize.Width * ScaleFactor), CInt(Me.Images.ImageSize.Height * ScaleFactor))
     End Sub
 
-    ''' <summary>
-    ''' The handler is wired to the AppsList field through Handles, not to the control's Name
-    ''' "livModernApps".
-    ''' </summary>
     Private Sub livModernApps_DoubleClick(sender As Object, e As EventArgs) Handles AppsList.DoubleClick
       ' The wait cursor stays up for as long as ListViewItem_DoubleClick blocks. It is reset only after
       ' that call returns.
       Me.Cursor = Cursors.WaitCursor
-      ' Sender is always AppsList, because this handler only handles AppsList.DoubleClick.
       AppHelper.ListViewItem_DoubleClick(CType(sender, ListView))
       Me.Cursor = Cursors.Default
     End Sub

@@ -5,11 +5,6 @@ Partial Public Class frmCustomSystem
     'Required by the Windows Form Designer
     Private components As System.ComponentModel.IContainer
 
-    ''' <summary>
-    ''' Fields declared WithEvents let methods bind to their events with Handles. Assigning a new
-    ''' object to such a field moves those handlers from the old object to the new one, and setting
-    ''' the field to Nothing detaches them.
-    ''' </summary>
     Friend WithEvents BalloonTip1 As DevComponents.DotNetBar.BalloonTip
     Friend WithEvents btnXRestore As DevComponents.DotNetBar.ButtonX
     Friend WithEvents ilDesktopIcon As System.Windows.Forms.ImageList
@@ -211,21 +206,9 @@ Partial Public Class frmCustomSystem
     Friend WithEvents cbDragDropSensitivity As System.Windows.Forms.CheckBox
     Friend WithEvents btnxCompatibilityManager As DevComponents.DotNetBar.ButtonX
 
-    ''' <summary>
-    ''' This field is declared without WithEvents, so no Handles clause can bind to its events. Any
-    ''' handler for it has to be attached with AddHandler.
-    ''' </summary>
     Private o_MyClsPersonalSet As Moudle_Function.MyClsPersonalSet
 
-    ''' <summary>
-    ''' This flag is False until something assigns it.
-    ''' </summary>
     Private expandablePanelHeightChanged As Boolean
-    ''' <summary>
-    ''' These String fields are Nothing, not an empty string, until they are assigned. Code that
-    ''' reads one before assignment gets Nothing, and calling a member on it throws a
-    ''' NullReferenceException.
-    ''' </summary>
     Private str1 As String
     Private str2 As String
     Private str3 As String

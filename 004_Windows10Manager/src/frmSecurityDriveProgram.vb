@@ -47,10 +47,6 @@ Partial Public Class frmSecurityDriveProgram
     Friend WithEvents stiDiskImmunity As DevComponents.DotNetBar.SuperTabItem
 
     Private objMyClsSysSecurity As New Moudle_Function.MyClsSysSecurity
-    ''' <summary>
-    ''' These texts are ordinary per-instance fields, not constants, so they can be replaced at run
-    ''' time before they are shown.
-    ''' </summary>
     Private strHideDriveHelp As String = "Hide all drives"
     Private strDiskWriteProtectionHelp As String = "Prevent access to drives via My Computer"
     Private strRestrictAppHelp As String = "Prevent all drives updates"
@@ -92,10 +88,6 @@ Partial Public Class frmSecurityDriveProgram
     ''' </summary>
     Private objWMI As Object = GetObject("winmgmts:\\.\root\cimv2")
 
-    ''' <summary>
-    ''' Field initializers such as objWMI and the two file paths run before InitializeComponent, so
-    ''' none of them can refer to a control.
-    ''' </summary>
     Public Sub New()
         InitializeComponent()
     End Sub
@@ -103,15 +95,11 @@ Partial Public Class frmSecurityDriveProgram
     'Form overrides dispose to clean up the component list.
     <System.Diagnostics.DebuggerNonUserCode()>
     Protected Overrides Sub Dispose(ByVal disposing As Boolean)
-        ' The check skips disposal when the designer created no container, which leaves components
-        ' as Nothing.
         Try
             If disposing AndAlso components IsNot Nothing Then
                 components.Dispose()
             End If
         Finally
-            ' Calling the base class in Finally means the form's own cleanup still runs even if
-            ' disposing the components throws.
             MyBase.Dispose(disposing)
         End Try
     End Sub
