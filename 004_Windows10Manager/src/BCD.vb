@@ -80,9 +80,9 @@ Module BCD
                                     If strResult.StartsWith("默认") Then
                                         ' The value kept is "{" plus the rest of the line, e.g.
                                         ' "默认  {abc}" gives "{abc}".
-                                        Dim arrTimeout() As String = strResult.Split("{"c)
-                                        If arrTimeout.Length > 1 Then
-                                            strCurrentDefaultIdentifier = "{" & arrTimeout(1).Trim
+                                        Dim arrIdentifier() As String = strResult.Split("{"c)
+                                        If arrIdentifier.Length > 1 Then
+                                            strCurrentDefaultIdentifier = "{" & arrIdentifier(1).Trim
                                         End If
                                         'Generally "{current}"
                                     ElseIf strResult.StartsWith("超时") Then
@@ -93,9 +93,9 @@ Module BCD
                                     strResult = StreamReader.ReadLine()
                                 End While
                             Else
-                                Dim arrTimeout() As String = strResult.Split("{"c)
-                                If arrTimeout.Length > 1 Then
-                                    BootParameter.identifier = "{" & arrTimeout(1).Trim
+                                Dim arrIdentifier() As String = strResult.Split("{"c)
+                                If arrIdentifier.Length > 1 Then
+                                    BootParameter.identifier = "{" & arrIdentifier(1).Trim
                                 End If
 
                                 ' Each line of the entry updates the shared BootParameter fields
@@ -147,8 +147,8 @@ Module BCD
                                 ' version and 6 version name. Cells 2 and 4 start empty because
                                 ' controls are hosted in them below, so this order must match
                                 ' those indexes.
-                                Dim C1 As New DevComponents.AdvTree.Node(strDescription)
-                                With C1
+                                Dim BootNode As New DevComponents.AdvTree.Node(strDescription)
+                                With BootNode
                                     .Cells.Add(New DevComponents.AdvTree.Cell(strDevice))
                                     .Cells.Add(New DevComponents.AdvTree.Cell(Nothing))
                                     .Cells.Add(New DevComponents.AdvTree.Cell(strIdentifier))
@@ -163,39 +163,39 @@ Module BCD
                                 ' The entry whose identifier matches the one read from the boot
                                 ' manager block is marked as default, and its button is disabled.
                                 If strIdentifier = strCurrentDefaultIdentifier Then
-                                    C1.Tag = EnumBootMode.defaultboot.ToString
+                                    BootNode.Tag = EnumBootMode.defaultboot.ToString
                                     objButtonX.Enabled = False
                                 Else
-                                    C1.Tag = EnumBootMode.otherboot.ToString
+                                    BootNode.Tag = EnumBootMode.otherboot.ToString
                                     objButtonX.Enabled = True
                                 End If
                                 ' objFrmBCD must be assigned before this runs, because the handler
                                 ' is bound to that instance.
                                 AddHandler objButtonX.Click, AddressOf objFrmBCD.HostedButtonXClickEvent
-                                C1.Cells(2).HostedControl = objButtonX
+                                BootNode.Cells(2).HostedControl = objButtonX
 
                                 Dim objComboBox As DevComponents.DotNetBar.Controls.ComboBoxEx = CType(CreateNewComboBox(), DevComponents.DotNetBar.Controls.ComboBoxEx)
                                 ' Invariant culture makes "6.1" parse as 6.1 whatever the user's
                                 ' decimal separator is. An unknown version stays 0.
-                                Dim dblOS As Single
-                                Single.TryParse(strOS, Globalization.NumberStyles.Float, Globalization.NumberFormatInfo.InvariantInfo, dblOS)
+                                Dim sngOS As Single
+                                Single.TryParse(strOS, Globalization.NumberStyles.Float, Globalization.NumberFormatInfo.InvariantInfo, sngOS)
                                 ' Index 0 (str1) is chosen only for a Standard policy on versions
                                 ' above 6.1, so Windows 7 (6.1) always shows index 1 (str2).
-                                If strBootMenuPolicy <> "" AndAlso strBootMenuPolicy.Contains("Standard") AndAlso dblOS > 6.1 Then 'GUI Boot
+                                If strBootMenuPolicy <> "" AndAlso strBootMenuPolicy.Contains("Standard") AndAlso sngOS > 6.1 Then 'GUI Boot
                                     objComboBox.SelectedIndex = 0
                                 Else 'Legacy Boot
                                     objComboBox.SelectedIndex = 1
                                 End If
                                 ' The menu style can be changed only on the default entry, and
                                 ' only on versions above 6.1.
-                                If Convert.ToString(C1.Tag) = EnumBootMode.defaultboot.ToString AndAlso dblOS > 6.1 Then
+                                If Convert.ToString(BootNode.Tag) = EnumBootMode.defaultboot.ToString AndAlso sngOS > 6.1 Then
                                     objComboBox.Enabled = True
                                 Else
                                     objComboBox.Enabled = False
                                 End If
-                                C1.Cells(4).HostedControl = objComboBox
-                                DPI.SetAdvTreeNodeHeight(C1)
-                                AdvTreeName.Nodes.Add(C1)
+                                BootNode.Cells(4).HostedControl = objComboBox
+                                DPI.SetAdvTreeNodeHeight(BootNode)
+                                AdvTreeName.Nodes.Add(BootNode)
                                 strDescription = ""
                                 strDevice = ""
                                 strIdentifier = ""
@@ -445,7 +445,7 @@ Module BCD
                 arrDrive = IO.DriveInfo.GetDrives()
                 For Each drive In arrDrive
                     If Partition.ToLower & "\" = drive.Name.ToLower Then
-                        Return drive.VolumeLabel.ToString
+                        Return drive.VolumeLabel
                     End If
                     Application.DoEvents()
                 Next
