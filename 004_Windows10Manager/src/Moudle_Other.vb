@@ -1,6 +1,6 @@
 ''' <summary>
 ''' Shared helpers of this program's forms; frmCompatibleManager imports it and uses none of its
-''' members yet.
+''' members.
 ''' </summary>
 Module Moudle_Other
 

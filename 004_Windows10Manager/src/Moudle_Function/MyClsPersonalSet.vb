@@ -1,8 +1,8 @@
 Namespace Moudle_Function
 
     ''' <summary>
-    ''' The personal settings behind frmCustomSystem. Its first commit declares a field of this
-    ''' type and uses no member of it.
+    ''' The personal settings behind frmCustomSystem, which declares a field of this type and uses
+    ''' no member of it.
     ''' </summary>
     Public Class MyClsPersonalSet
 
