@@ -119,9 +119,9 @@ Namespace Global.App.Payloads
         Public ReadOnly OpenShellWindowsSettingsFolder As String = AppHelper.gCurrentDir & "Settings"
 
         ''' <summary>The entries' icon file and the index of their icon in it.</summary>
-        Public ReadOnly SettingsPath As String = AppHelper.SystemFolder
-        Public ReadOnly SettingsSubFolder As String = "shell32.dll"
-        Public ReadOnly ModernString As String = "0"
+        Public ReadOnly SettingsIconFolder As String = AppHelper.SystemFolder
+        Public ReadOnly SettingsIconFile As String = "shell32.dll"
+        Public ReadOnly SettingsIconIndex As String = "0"
 
     End Module
 

@@ -22,7 +22,7 @@ Public Class frmModernSettings
                 ' Removes every "App_" in the name, not only a leading one, so the shown name is
                 ' the file name without extension minus that text.
                 Dim iconName As String = Path.GetFileNameWithoutExtension(iconFileFullName).Replace("App_", "")
-                AppHelper.AddProgramToListView(OpenShellWindowsSettingsFolder & "_Apps", iconName, AppList, IconImageList, iconFileFullName, "", False, SettingsPath & SettingsSubFolder, ModernString)
+                AppHelper.AddProgramToListView(OpenShellWindowsSettingsFolder & "_Apps", iconName, AppList, IconImageList, iconFileFullName, "", False, SettingsIconFolder & SettingsIconFile, SettingsIconIndex)
             End If
         Next
 
